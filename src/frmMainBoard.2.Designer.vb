@@ -1,0 +1,51 @@
+Partial Class frmMainBoard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumberBox24 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox23 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox22 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox21 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox20 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox42 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox79 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox78 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox77 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox76 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox75 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox74 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox73 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox72 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox71 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox70 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox69 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox68 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox67 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox66 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox65 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox64 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox63 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox62 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox61 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox60 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox59 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox58 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox57 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox56 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox55 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox54 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox53 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox52 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox51 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox50 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox35 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox49 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox48 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox47 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox46 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox45 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox44 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox43 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox42 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmMainBoard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Start_Button As System.Windows.Forms.Button
+    Friend WithEvents BetOneButton As System.Windows.Forms.Button
+    Friend WithEvents EraseButton As System.Windows.Forms.Button
+    Friend WithEvents ChangeButton As System.Windows.Forms.Button
+    Friend WithEvents PlayMaxButton As System.Windows.Forms.Button
+    Friend WithEvents CreditsLabel As System.Windows.Forms.Label
+    Friend WithEvents AmountBetLabel As System.Windows.Forms.Label
+    Friend WithEvents CenterStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents LowerDisplay As System.Windows.Forms.Label
+    Friend WithEvents PicBoxControl1 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox0 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox19 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox17 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox15 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox20 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox39 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox38 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox37 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox36 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox35 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox34 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox33 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox32 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox31 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox30 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox31 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox29 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox28 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox27 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox26 As System.Windows.Forms.PictureBox
+    Friend WithEvents NumberBox25 As System.Windows.Forms.PictureBox
+End Class
