@@ -76,7 +76,9 @@ Module GlobalRoutines
 
 #Region "API_Declarations"
 
-    Public Declare Function GetTickCount Lib "kernel32" () As UInteger
+    Public Function GetTickCount() As UInteger
+        Return CUInt(CLng(Environment.TickCount) And &HFFFFFFFFL)
+    End Function
 
 #End Region
 

@@ -100,6 +100,7 @@ Public Class frmAutoPlay
         ' Shows the same halved count the slider starts at; the trailing 0 in the format makes a
         ' zero count read 0.
         AutoPlayNumberLabel.Text = Format((dAutoPlays \ 2), "###,###,###,##0")
+        dAutoPlays = AutoPlaySpeedSlider.Value
         AutoCreditsLabel.Text = Format(CType(dCredits, Double), "###,###,###,##0")
         AutoBetLabel.Text = iAmountBet
 

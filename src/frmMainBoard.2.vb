@@ -273,8 +273,8 @@ Partial Public Class frmMainBoard
         '   with must attention
 
         dPay(0, 0) = 0
-        ' dPay(Marked - 1, Hits - 1) is the multiplier applied to the amount bet. For example, 4
-        ' marked with 4 hits at a bet of 3 gives 3 * 800 = 2400. Row 0, for one spot marked, is
+        ' dPay(Marked - 1, Hits - 1) is the multiplier applied to the amount bet. For example, 5
+        ' marked with 5 hits at a bet of 3 gives 3 * 800 = 2400. Row 0, for one spot marked, is
         ' all zero.
         dPay(0, 1) = 0
         dPay(0, 2) = 0

@@ -39,7 +39,7 @@ Partial Public Class frmMainBoard
             For i = 1 To dWinnings
                 LowerDisplay.Text = "Winner Paid " & Format(i, "###,###,##0")
                 CreditsLabel.Text = Format(i + dCredits, "###,###,##0")
-                If bSoundEnabled And bFastMode = False Then PlaySound("data\money_sound.dat")
+                If If(bAutoPlayMode, bTempSoundEnabled, bSoundEnabled) And bFastMode = False Then PlaySound("Data\money_sound.dat")
                 If bFastMode = False Then Delay(100)
                 If dWinnings > 100 And bFastMode = False Then CenterStatusLabel.Text = "Press Space Bar to bypass Visual Credit Counting."
                 ' bPayNow is set by the space key in frmMainBoard_KeyDown and cleared at the start
@@ -748,7 +748,7 @@ quickmode:
         DisableLowerButtons()
         bAutoPlayMode = True
         CenterStatusLabel.Text = "Press The Escape Key To Exit Auto Play."
-        For i2 = 0 To dAutoPlays
+        For i2 = 1 To dAutoPlays
             RunAutoGame()
             Text = "Auto Playing:  " & Format(i2, "###,###,###,##0") & " Of " & Format(dAutoPlays, _
                 "###,###,###,##0") & " Boards Dealt. AutoPlay Return " & Format(AutoReturnPercentage(), "##.#0%")
@@ -801,11 +801,11 @@ quickmode:
                 iTotalSpotsHit(iDrawNumbers(iDx)) = iTotalSpotsHit(iDrawNumbers(iDx)) + 1
 
                 NumberBox(iDrawNumbers(iDx)).Image = objHitCheck
-                If bSoundEnabled And bFastMode = False Then PlaySound("Data\hit_sound.dat")
+                If bTempSoundEnabled And bFastMode = False Then PlaySound("Data\hit_sound.dat")
                 SpotsHitLabel.Text = iSpotsHit
             Else
                 NumberBox(iDrawNumbers(iDx)).Image = BoxHolder(iDrawNumbers(iDx))
-                If bSoundEnabled And bFastMode = False Then PlaySound("Data\draw_sound.dat")
+                If bTempSoundEnabled And bFastMode = False Then PlaySound("Data\draw_sound.dat")
             End If
             ' The win display starts at the second hit, matching the 2-hit minimum in PayMe.
             If iSpotsHit > 1 Then ShowWin(iSpotsHit, iTotalMarked)
