@@ -32,7 +32,7 @@ Public Class frmOptions
 
         ' End stops the process right after both forms are closed, so nothing after this call
         ' runs.
-        frmMainBoard.Close()
+        Application.Exit()
         Me.Close()
         End
 
