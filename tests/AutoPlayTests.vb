@@ -7,10 +7,7 @@ Public Class AutoPlayTests
                   Sub(dialog)
                       Dim autoPlay = CType(dialog, frmAutoPlay)
                       If choose IsNot Nothing Then choose(autoPlay)
-                      If boards > 0 Then
-                          autoPlay.AutoPlaySpeedSlider.Value = boards
-                          Raise(autoPlay.AutoPlaySpeedSlider, "OnScroll", EventArgs.Empty)
-                      End If
+                      If boards > 0 Then Slide(autoPlay.AutoPlaySpeedSlider, boards)
                       Click(autoPlay.AutoStartButton)
                   End Sub)
     End Sub
@@ -63,8 +60,7 @@ Public Class AutoPlayTests
     <Fact>
     Public Sub FastModeKnobTurnsFastModeOnAndOffAndARunInItDoesNotPause()
         Dim board = BoardWithSpots(3, 40)
-        board.SpeedControl.Value = 305
-        Raise(board.SpeedControl, "OnScroll", EventArgs.Empty)
+        Slide(board.SpeedControl, 305)
         Dim clock = Stopwatch.StartNew()
         AutoPlay(board, 5, Sub(dialog)
                                Click(dialog.FastModeKnob)

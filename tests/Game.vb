@@ -41,8 +41,7 @@ Friend Module Game
         For Each spot In spots
             Click(Cell(board, spot))
         Next
-        board.SpeedControl.Value = board.SpeedControl.Maximum
-        Raise(board.SpeedControl, "OnScroll", EventArgs.Empty)
+        Slide(board.SpeedControl, board.SpeedControl.Maximum)
         Return board
     End Function
 
@@ -57,6 +56,12 @@ Friend Module Game
         Raise(control, "OnMouseDown", args)
         Raise(control, "OnClick", args)
         Raise(control, "OnMouseUp", args)
+    End Sub
+
+    ''' <summary>Moves a slider as the mouse does, raising its Scroll event.</summary>
+    Friend Sub Slide(ByVal slider As TrackBar, ByVal value As Integer)
+        slider.Value = value
+        Raise(slider, "OnScroll", EventArgs.Empty)
     End Sub
 
     Friend Sub Key(ByVal board As Form, ByVal code As Keys)

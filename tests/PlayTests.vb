@@ -103,8 +103,7 @@ Public Class PlayTests
     <Fact>
     Public Sub TheSpeedSliderSetsThePauseBetweenDrawnNumbers()
         Dim board = BoardWithSpots(7, 8)
-        board.SpeedControl.Value = 455
-        Raise(board.SpeedControl, "OnScroll", EventArgs.Empty)
+        Slide(board.SpeedControl, 455)
         Assert.Equal(50, lGameSpeed)
         Dim clock = Stopwatch.StartNew()
         Click(board.Start_Button)
