@@ -7,12 +7,9 @@ Imports System.Reflection
 Friend Module Game
 
     ''' <summary>The saves of a test run go to a folder of its own, set before the game runs.</summary>
-    Friend ReadOnly ConfigHome As String = SetConfigHome(IO.Path.Combine(IO.Path.GetTempPath(), "VegasVideoKenoTests" & Process.GetCurrentProcess().Id))
-
-    Private Function SetConfigHome(ByVal folder As String) As String
-        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", folder)
-        Return folder
-    End Function
+    Sub New()
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(IO.Path.GetTempPath(), "VegasVideoKenoTests" & Process.GetCurrentProcess().Id))
+    End Sub
 
     Friend Function SaveFile() As String
         Return IO.Path.Combine(FileIO.SpecialDirectories.CurrentUserApplicationData, "NKVar.dat")
