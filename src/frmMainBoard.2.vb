@@ -516,6 +516,7 @@ Partial Public Class frmMainBoard
 
         ' disable the lower screen button options
 
+        PicBoxControl1.Focus()    ' the board takes the keys, so Space can't click a dimmed button
         BetOneButton.Enabled = False
         BetOneButton.Image = My.Resources.betone_dim
         Start_Button.Enabled = False

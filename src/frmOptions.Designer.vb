@@ -71,6 +71,7 @@ Partial Class frmOptions
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(250, 250)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(111, 31)
@@ -80,6 +81,7 @@ Partial Class frmOptions
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Location = New System.Drawing.Point(86, 250)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(111, 31)

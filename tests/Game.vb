@@ -46,9 +46,10 @@ Friend Module Game
         Return CType(board.Controls("NumberBox" & spot), PictureBox)
     End Function
 
-    ''' <summary>A left click: refused on a dim control, as the mouse is.</summary>
+    ''' <summary>A left click: refused on a dim control, as the mouse is; it takes the focus as the mouse gives it.</summary>
     Friend Sub Click(ByVal control As Control)
         Assert.True(control.Enabled, control.Name & " is dim")
+        If control.CanSelect Then control.Select()
         Dim args As New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)
         Raise(control, "OnMouseDown", args)
         Raise(control, "OnClick", args)

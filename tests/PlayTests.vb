@@ -111,22 +111,27 @@ Public Class PlayTests
     End Sub
 
     <Fact>
-    Public Sub SpaceDuringTheCreditCountPaysTheWholeWinAtOnce()
-        Dim board = NewBoard()
-        iAmountBet = 1
-        board.iTotalMarked = 5
-        board.iSpotsHit = 5
-        Dim timer As New Timer With {.Interval = 300}
+    Public Sub SpaceFromTheKeyboardPaysTheWholeWinAtOnceAndStartsNoBoard()
+        Dim board = BoardWithSpots(7, 8)
+        For bet = 2 To 4
+            Click(board.BetOneButton)
+        Next
+        ' Every number is drawn, so both spots hit and 4 * 12 credits are counted 100 ms apart.
+        board.iDrawAmount = 79
+        Dim timer As New Timer With {.Interval = 700}
         AddHandler timer.Tick, Sub()
                                    timer.Stop()
-                                   Key(board, Keys.Space)
+                                   SendKeys.SendWait(" ")
                                End Sub
         timer.Start()
         Dim clock = Stopwatch.StartNew()
-        Raise(board, "PayMe")
-        Assert.InRange(clock.ElapsedMilliseconds, 0, 5000)
-        Assert.Equal(5800, dCredits)
-        Assert.Equal("Winner Paid 800", board.LowerDisplay.Text)
+        Click(board.Start_Button)
+        Assert.Equal("Total Boards Played: 1", board.CardsDealtLabel.Text)
+        Assert.Equal(5000 - 4 + 48, dCredits)
+        Assert.InRange(clock.ElapsedMilliseconds, 0, 3000)
+
+        SendKeys.SendWait(" ")
+        Assert.Equal("Total Boards Played: 1", board.CardsDealtLabel.Text)
     End Sub
 
     <Fact>
