@@ -117,11 +117,10 @@ Module GlobalRoutines
         ' the current time.
         Randomize(Int(DateAndTime.Now.ToOADate) + DateAndTime.Timer) 'mix it up
 
-        ' Positions 0 to j hold the balls not yet drawn. Int(j * Rnd()) picks from 0 to j-1, or 0
-        ' when j is 0. Ball j then fills the emptied slot, so iDrawNumbers ends with each of 0 to
-        ' 79 once.
+        ' Positions 0 to j hold the balls not yet drawn. Int((j + 1) * Rnd()) picks from 0 to j.
+        ' Ball j then fills the emptied slot, so iDrawNumbers ends with each of 0 to 79 once.
         For j = MaxIndex To 0 Step -1
-            DrawNum = Int(j * Rnd()) 'draw a number
+            DrawNum = Int((j + 1) * Rnd()) 'draw a number
             iDrawNumbers(MaxIndex - j) = BallNumber(DrawNum) 'Get the number drawn
             BallNumber(DrawNum) = BallNumber(j)
 

@@ -85,21 +85,21 @@ Public Class frmAutoPlay
         AutoStartButton.Enabled = True
         AutoStartButton.Image = My.Resources.Resources.autostartlit
 
-        ' Plays the credits can cover at the current bet, rounded: 1,000 credits at a bet of 4
-        ' gives 250. Math.Round sends halves to the even number, so 10 credits at 4 gives 2.
-        dAutoPlays = Math.Round(CType(dCredits, Long) / iAmountBet)
+        ' Whole plays the credits can cover at the current bet: 1,000 credits at a bet of 4 gives
+        ' 250, and 7 credits at 4 gives 1.
+        dAutoPlays = CType(dCredits, Long) \ iAmountBet
         ' Capped so the slider never offers more than 250,000 plays.
         If dAutoPlays > 250000 Then
             dAutoPlays = 250000
         End If
         AutoPlaySpeedSlider.Maximum = CType(dAutoPlays, Integer)
         AutoPlaySpeedSlider.Minimum = 1
-        ' The slider starts at half its range by integer division: a maximum of 250 starts at 125.
-        AutoPlaySpeedSlider.Value = CType((dAutoPlays \ 2), Integer)
+        ' The slider starts at half its range by integer division, and at no less than its
+        ' minimum: a maximum of 250 starts at 125, and a maximum of 1 at 1.
+        AutoPlaySpeedSlider.Value = Math.Max(CType((dAutoPlays \ 2), Integer), AutoPlaySpeedSlider.Minimum)
 
-        ' Shows the same halved count the slider starts at; the trailing 0 in the format makes a
-        ' zero count read 0.
-        AutoPlayNumberLabel.Text = Format((dAutoPlays \ 2), "###,###,###,##0")
+        ' Shows the count the slider starts at.
+        AutoPlayNumberLabel.Text = Format(AutoPlaySpeedSlider.Value, "###,###,###,##0")
         dAutoPlays = AutoPlaySpeedSlider.Value
         AutoCreditsLabel.Text = Format(CType(dCredits, Double), "###,###,###,##0")
         AutoBetLabel.Text = iAmountBet

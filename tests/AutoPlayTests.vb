@@ -55,6 +55,11 @@ Public Class AutoPlayTests
         AutoPlay(board, 0, Sub(dialog) shown = dialog.AutoPlayNumberLabel.Text)
         Assert.Equal("2", shown)
         Assert.Equal(2, dTotalCardsDealt)
+
+        dCredits = 1
+        AutoPlay(board, 0, Sub(dialog) shown = dialog.AutoPlayNumberLabel.Text)
+        Assert.Equal("1", shown)
+        Assert.Equal(3, dTotalCardsDealt)
     End Sub
 
     <Fact>

@@ -67,6 +67,18 @@ Public Class PlayTests
         Assert.Equal("Total Boards Played: 1", board.CardsDealtLabel.Text)
     End Sub
 
+    ''' <summary>A fair shuffle leaves ball 79 - k at place k in about two draws of three; one that never swaps a ball with itself, in none.</summary>
+    <Fact>
+    Public Sub TheDrawCanLeaveABallInItsPlace()
+        Dim inPlace = 0
+        For draw = 1 To 30
+            Threading.Thread.Sleep(10)    ' each draw reseeds from the clock
+            GenerateNumbers()
+            If Enumerable.Range(0, 80).Any(Function(k) iDrawNumbers(k) = 79 - k) Then inPlace += 1
+        Next
+        Assert.NotEqual(0, inPlace)
+    End Sub
+
     <Fact>
     Public Sub ABoardPaysTheBetTimesThePayTableEntryFromTwoHits()
         Dim board = NewBoard()
