@@ -83,14 +83,13 @@ Module GlobalRoutines
 #End Region
 
     ''' <summary>
-    ''' Waits at least z milliseconds while pumping messages, so other event handlers can run before
+    ''' Waits at least the given milliseconds while pumping messages, so other event handlers can run before
     ''' it returns. For example, Delay(500) returns once 500 ticks have passed.
     ''' </summary>
-    Public Sub Delay(ByVal z As Long)
+    Public Sub Delay(ByVal Milliseconds As Long)
         Dim lngCurrentTickCount As Long
         Dim lngResumeTickCount As Long
-        lngResumeTickCount = GetTickCount()
-        lngResumeTickCount = GetTickCount() + z
+        lngResumeTickCount = GetTickCount() + Milliseconds
         Do
             My.Application.DoEvents()
             lngCurrentTickCount = GetTickCount()

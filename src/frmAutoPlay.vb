@@ -1,6 +1,4 @@
 Public Class frmAutoPlay
-    Dim sTempx As Integer
-
 
     ''' <summary>
     ''' While the left button is held, each move nudges the knob one pixel toward the other end:
@@ -36,7 +34,6 @@ Public Class frmAutoPlay
 
     Private Sub FastModeKnob_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FastModeKnob.MouseDown
         System.Windows.Forms.Application.DoEvents()
-        sTempx = Me.Left
     End Sub
 
     ''' <summary>
@@ -87,7 +84,7 @@ Public Class frmAutoPlay
 
         ' Whole plays the credits can cover at the current bet: 1,000 credits at a bet of 4 gives
         ' 250, and 7 credits at 4 gives 1.
-        dAutoPlays = CType(dCredits, Long) \ iAmountBet
+        dAutoPlays = dCredits \ iAmountBet
         ' Capped so the slider never offers more than 250,000 plays.
         If dAutoPlays > 250000 Then
             dAutoPlays = 250000
@@ -96,12 +93,12 @@ Public Class frmAutoPlay
         AutoPlaySpeedSlider.Minimum = 1
         ' The slider starts at half its range by integer division, and at no less than its
         ' minimum: a maximum of 250 starts at 125, and a maximum of 1 at 1.
-        AutoPlaySpeedSlider.Value = Math.Max(CType((dAutoPlays \ 2), Integer), AutoPlaySpeedSlider.Minimum)
+        AutoPlaySpeedSlider.Value = Math.Max(CType(dAutoPlays \ 2, Integer), AutoPlaySpeedSlider.Minimum)
 
         ' Shows the count the slider starts at.
         AutoPlayNumberLabel.Text = Format(AutoPlaySpeedSlider.Value, "###,###,###,##0")
         dAutoPlays = AutoPlaySpeedSlider.Value
-        AutoCreditsLabel.Text = Format(CType(dCredits, Double), "###,###,###,##0")
+        AutoCreditsLabel.Text = Format(dCredits, "###,###,###,##0")
         AutoBetLabel.Text = iAmountBet
 
     End Sub
@@ -154,14 +151,13 @@ Public Class frmAutoPlay
 
     Private Sub SoundKnob_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SoundKnob.MouseDown
         System.Windows.Forms.Application.DoEvents()
-        sTempx = Me.Left
     End Sub
 
     Private Sub AutoPlaySpeedSlider_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoPlaySpeedSlider.Scroll
 
         dAutoPlays = AutoPlaySpeedSlider.Value
 
-        AutoPlayNumberLabel.Text = Format(CType(dAutoPlays, Double), "###,###,###,##0")
+        AutoPlayNumberLabel.Text = Format(dAutoPlays, "###,###,###,##0")
     End Sub
 
     ''' <summary>

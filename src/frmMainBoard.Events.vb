@@ -4,8 +4,6 @@ Imports Microsoft.DirectX.AudioVideoPlayback
 Partial Public Class frmMainBoard
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Pays the current bet from the dPay table, with the row chosen by spots marked and the column
     ''' by spots hit. For example, 5 marked, 3 hits and a bet of 4 pays 4 * dPay(4, 2). With fewer
@@ -27,7 +25,7 @@ Partial Public Class frmMainBoard
         End If
         ' Hits are checked before indexing, so the column index (hits - 1) is never below 1.
         If iSpotsHit > 1 Then
-            dWinnings = iAmountBet * dPay((iMarkCount) - 1, iHits - 1)
+            dWinnings = iAmountBet * dPay(iMarkCount - 1, iHits - 1)
 
             ' Fast mode jumps past the counting animation but still reaches the crediting steps
             ' below.
@@ -95,7 +93,7 @@ quickmode:
     ''' </summary>
     Public Sub Writefile()
 
-        Dim dContext As Double
+        Dim dTotalMarked As Double
         Dim iLoopIndex As Integer
         Dim sFilename As String
 
@@ -110,9 +108,9 @@ quickmode:
 
         ' The marked count goes through a Double because ReadFile reads it back with ReadDouble;
         ' writing the Integer directly would shift every later field by four bytes.
-        dContext = iTotalMarked
+        dTotalMarked = iTotalMarked
 
-        theBinaryWriter.Write(dContext)
+        theBinaryWriter.Write(dTotalMarked)
 
         For iLoopIndex = 0 To 79
             theBinaryWriter.Write(bSpotMarked(iLoopIndex))
@@ -179,8 +177,8 @@ quickmode:
     ''' a message box.
     ''' </summary>
     Private Sub PlaySound(ByVal FileName As String)
-        Dim nullVariable As New WaveFormat
-        Dim objBufferDesc As BufferDescription = New BufferDescription(nullVariable)
+        Dim objWaveFormat As New WaveFormat
+        Dim objBufferDesc As BufferDescription = New BufferDescription(objWaveFormat)
 
         objBufferDesc.ControlVolume = True
 
@@ -273,7 +271,7 @@ quickmode:
         Next
     End Sub
 
-    Private Sub AmountWonLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LowerDisplay.Click
+    Private Sub LowerDisplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LowerDisplay.Click
         Dim i As Integer
         For i = 0 To 79
             NumberBox(i).Image = Nothing

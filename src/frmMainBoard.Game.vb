@@ -21,10 +21,10 @@ Partial Public Class frmMainBoard
         '   First set the array box to the
         '   proper graphic control
 
-        NumberBox(0) = NumberBox0
         ' Index is the board number minus one, so a drawn value from 0 to 79 is used directly as
         ' the index into NumberBox, BoxHolder and bSpotMarked. Index 21 is set further down, so
         ' every slot from 0 to 79 still gets a control.
+        NumberBox(0) = NumberBox0
         NumberBox(1) = NumberBox1
         NumberBox(2) = NumberBox2
         NumberBox(3) = NumberBox3
@@ -172,9 +172,9 @@ Partial Public Class frmMainBoard
 
         '   Images of the drawn numbers
 
-        BoxHolder(0) = My.Resources.C1
         ' BoxHolder(n) is the drawn-number image for board number n + 1, which is the same
         ' indexing as NumberBox.
+        BoxHolder(0) = My.Resources.C1
         BoxHolder(1) = My.Resources.C2
         BoxHolder(2) = My.Resources.C3
         BoxHolder(3) = My.Resources.C4
@@ -272,10 +272,10 @@ Partial Public Class frmMainBoard
         '   to run and system[ay this game this game
         '   with must attention
 
-        dPay(0, 0) = 0
         ' dPay(Marked - 1, Hits - 1) is the multiplier applied to the amount bet. For example, 5
         ' marked with 5 hits at a bet of 3 gives 3 * 800 = 2400. Row 0, for one spot marked, is
         ' all zero.
+        dPay(0, 0) = 0
         dPay(0, 1) = 0
         dPay(0, 2) = 0
         dPay(0, 3) = 0
